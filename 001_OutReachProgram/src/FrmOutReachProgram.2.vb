@@ -1,0 +1,4 @@
+Partial Public Class FrmOutReachProgram
+    Inherits System.Windows.Forms.Form
+
+End Class
