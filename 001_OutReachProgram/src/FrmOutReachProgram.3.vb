@@ -86,6 +86,8 @@ Partial Public Class FrmOutReachProgram
         chkHousingAssistance.Checked = False
         chkHygieneItems.Checked = False
         chkSmallAppliances.Checked = False
+        chkOther.Checked = False
+        txtOther.Clear()
 
         FrmHousingAssistance.chkAbleToMaintainHome.Checked = False
         FrmHousingAssistance.chkHealthCare.Checked = False
@@ -220,6 +222,25 @@ Partial Public Class FrmOutReachProgram
             prgOutReachProgram.PerformStep()
             intProgressCheck += 1
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Looks through the intakes submitted in this window for the last name (case ignored) and an
+    ''' SSN ending in the digits searched for. The four managers add one entry each per submit, so
+    ''' the same index reads one intake in all of them.
+    ''' </summary>
+    Private Sub btnReturningClient_Click(sender As Object, e As EventArgs) Handles btnReturningClient.Click
+        For intClient As Integer = 0 To objContactInfoManager.LastNames.Count - 1
+            If txtLastFourSSNSearch.TextLength > 0 And
+                String.Equals(objContactInfoManager.LastNames(intClient), txtLastNameSearch.Text, StringComparison.OrdinalIgnoreCase) And
+                objPersonalInfoManager.SSNs(intClient).EndsWith(txtLastFourSSNSearch.Text) Then
+                MessageBox.Show("Client found: " & objContactInfoManager.FirstNames(intClient) & " " &
+                                objContactInfoManager.MiddleNames(intClient) & ". " & objContactInfoManager.LastNames(intClient) &
+                                ", telephone " & objContactInfoManager.Telephones(intClient), "Search for Client")
+                Exit Sub
+            End If
+        Next
+        MessageBox.Show("No client was found.", "Search for Client")
     End Sub
 
     Private Sub lblLinkClientOptions_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lblLinkClientOptions.LinkClicked
@@ -586,5 +607,61 @@ Partial Public Class FrmOutReachProgram
         If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
+    End Sub
+
+    Private Sub txtIncome_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtIncome.KeyPress, txtUtilities.KeyPress,
+        txtFood.KeyPress, txtResedentialPayment.KeyPress, txtAutomotivePayment.KeyPress, txtInsurancePayment.KeyPress, txtMiscExpenses.KeyPress
+        If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) Then
+            e.Handled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Clothing opens on the season of monthCurrent: winter from October to March, summer from
+    ''' April to September. Both lists share one spot, so the other is hidden and this one raised.
+    ''' </summary>
+    Private Sub chkClothing_CheckedChanged(sender As Object, e As EventArgs) Handles chkClothing.CheckedChanged
+        If chkClothing.Checked Then
+            Dim blnSummer As Boolean = CInt(monthCurrent) >= 4 And CInt(monthCurrent) <= 9
+            FrmClothingItems.grpWinterItems.Visible = Not blnSummer
+            FrmClothingItems.grpSummerItems.Visible = blnSummer
+            If blnSummer Then
+                FrmClothingItems.grpSummerItems.BringToFront()
+            Else
+                FrmClothingItems.grpWinterItems.BringToFront()
+            End If
+            FrmClothingItems.Show()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Checking a service opens its form. Unchecking, ClearAll's included, opens nothing.
+    ''' </summary>
+    Private Sub chkHousingAssistance_CheckedChanged(sender As Object, e As EventArgs) Handles chkHousingAssistance.CheckedChanged
+        If chkHousingAssistance.Checked Then
+            FrmHousingAssistance.Show()
+        End If
+    End Sub
+
+    Private Sub chkEmploymentAssistance_CheckedChanged(sender As Object, e As EventArgs) Handles chkEmploymentAssistance.CheckedChanged
+        If chkEmploymentAssistance.Checked Then
+            FrmEmploymentAssistance.Show()
+        End If
+    End Sub
+
+    Private Sub chkHouseholdItems_CheckedChanged(sender As Object, e As EventArgs) Handles chkHouseholdItems.CheckedChanged
+        If chkHouseholdItems.Checked Then
+            FrmHouseholdItems.Show()
+        End If
+    End Sub
+
+    Private Sub chkHygieneItems_CheckedChanged(sender As Object, e As EventArgs) Handles chkHygieneItems.CheckedChanged
+        If chkHygieneItems.Checked Then
+            FrmHygieneItems.Show()
+        End If
+    End Sub
+
+    Private Sub chkOther_CheckedChanged(sender As Object, e As EventArgs) Handles chkOther.CheckedChanged
+        txtOther.Visible = chkOther.Checked
     End Sub
 End Class

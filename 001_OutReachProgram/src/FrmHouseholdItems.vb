@@ -1,0 +1,3 @@
+Public Class FrmHouseholdItems
+
+End Class

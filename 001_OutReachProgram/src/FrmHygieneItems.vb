@@ -1,0 +1,3 @@
+Public Class FrmHygieneItems
+
+End Class
