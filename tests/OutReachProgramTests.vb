@@ -136,6 +136,7 @@ Public Class OutReachProgramTests
         Assert.False(frmEmployment.chkResume.Checked Or frmEmployment.rbtnFullTime.Checked Or frmHousehold.chkDishes.Checked Or
                      frmHygiene.chkFemale.Checked Or frmHousing.chkHomeless.Checked)
         Assert.Equal(0D, frmHousehold.nmcPotsAndPans.Value + frmHygiene.nmcGirls.Value)
+        Assert.Equal("Hendricks and Morgan Counties:", frmHousing.TextBox1.Text)
     End Sub
 
     <Fact>

@@ -94,10 +94,6 @@ Partial Public Class FrmOutReachProgram
         FrmHousingAssistance.chkHomeless.Checked = False
         FrmHousingAssistance.chkPermanentHousingAssistance.Checked = False
         FrmHousingAssistance.chkTransitional.Checked = False
-        FrmHousingAssistance.TextBox1.Clear()
-        FrmHousingAssistance.TextBox2.Clear()
-        FrmHousingAssistance.TextBox3.Clear()
-        FrmHousingAssistance.TextBox4.Clear()
 
 
         FrmEmploymentAssistance.chkComputerTraining.Checked = False
