@@ -236,6 +236,11 @@ Public Class OutReachProgramTests
         frm.nmcZeroToFour.DownButton()
         frm.nmcEightyPlus.DownButton()
         Assert.Equal("5", frm.lblTotalDependents.Text)
+
+        frm.nmcFiveToEighteen.Value = 4
+        Assert.Equal("8", frm.lblTotalDependents.Text)
+        frm.nmcZeroToFour.Value = 0
+        Assert.Equal("7", frm.lblTotalDependents.Text)
     End Sub
 
     <Fact>
@@ -263,6 +268,7 @@ Public Class OutReachProgramTests
         ReachServices("Smith", "6789", "0100")
         frm.chkIncomeVeteransBenefits.Checked = True
         frm.chkFood.Checked = True
+        frm.chkHousingAssistance.Checked = True
         frm.chkOther.Checked = True
         frm.txtOther.Text = "Bus pass"
         frm.btnServicesSubmit.PerformClick()
@@ -270,6 +276,8 @@ Public Class OutReachProgramTests
 
         Assert.Equal({"Smith", "Jones"}, Contacts().LastNames)
         Assert.Equal({"317-555-0100", "317-555-0199"}, Contacts().Telephones)
+        Assert.Equal({"IN", "IN"}, Contacts().States)
+        Assert.Equal({"ann@example.org", "ann@example.org"}, Contacts().Emails)
         Assert.Equal({"123456789", "123454321"}, Personal().SSNs)
         Assert.Equal({"04/9/1970", "04/9/1970"}, Personal().Births)
         Assert.Equal({"Female", "Female"}, Personal().Sexes)
@@ -279,6 +287,7 @@ Public Class OutReachProgramTests
         Assert.Equal({True, False}, objFinancial.VetBen)
         Dim objServices = CType(FieldOf(frm, "objServicesManager"), clsServicesManager)
         Assert.Equal({True, False}, objServices.ServiceFood)
+        Assert.Equal({True, False}, objServices.ServiceHousing)
         Assert.Equal({"Bus pass", ""}, objServices.ServiceOther)
         Assert.Equal(40, frm.prgOutReachProgram.Value)
     End Sub
@@ -352,6 +361,8 @@ Public Class OutReachProgramTests
         SetField(frm, "monthCurrent", "01")
         frm.chkClothing.Checked = True
         Dim frmClothing = ShownForms(Of FrmClothingItems)().Single()
+        Assert.Equal({"Brown", "Black"}, frmClothing.cboBelt.Items.Cast(Of String)().ToArray())
+        Assert.Equal({"Tall Socks", "Short Socks"}, frmClothing.cboSocks.Items.Cast(Of String)().ToArray())
         frmClothing.btnSummerItems.PerformClick()
         Assert.True(frmClothing.grpSummerItems.Visible)
         Assert.False(frmClothing.grpWinterItems.Visible)

@@ -94,6 +94,8 @@ Public Class WindowsApplication1Tests
         Assert.Equal("7", frm.lblTotalDependents.Text)
         frm.nmcZeroToFour.DownButton()
         Assert.Equal("6", frm.lblTotalDependents.Text)
+        frm.nmcFiveToEighteen.Value = 4
+        Assert.Equal("9", frm.lblTotalDependents.Text)
     End Sub
 
     <Fact>
@@ -132,6 +134,12 @@ Public Class WindowsApplication1Tests
         Dim frmService = ShownForms(Of FrmServiceAssistance)().Single()
         frmService.chkPermanentHousingAssistance.Checked = True
         Assert.True(frmService.grpSSVFAssistance.Visible)
+        frmService.chkPermanentHousingAssistance.Checked = False
+        Assert.False(frmService.grpSSVFAssistance.Visible)
+        frmService.chkPermanentHousingAssistance.Checked = True
+        Assert.Equal("Long Johns|Skull Cap|Waterproof,Cloth|Infinity,Normal|Heavy,Light|Tall Socks,Short Socks",
+            String.Join("|", {frmService.ComboBox8, frmService.ComboBox7, frmService.ComboBox12, frmService.ComboBox14, frmService.ComboBox13, frmService.ComboBox18}.
+                Select(Function(cbo) String.Join(",", cbo.Items.Cast(Of String)()))))
         frmService.chkHealthCare.Checked = True
         frmService.chkHomeless.Checked = True
         frmService.btnHousingSubmit.PerformClick()

@@ -451,7 +451,7 @@ Partial Class FrmClothingItems
         'cboSocks
         '
         Me.cboSocks.FormattingEnabled = True
-        Me.cboSocks.Items.AddRange(New Object() {"Boots", "Dress", "Tennis"})
+        Me.cboSocks.Items.AddRange(New Object() {"Tall Socks", "Short Socks"})
         Me.cboSocks.Location = New System.Drawing.Point(98, 173)
         Me.cboSocks.Name = "cboSocks"
         Me.cboSocks.Size = New System.Drawing.Size(121, 21)
@@ -614,7 +614,7 @@ Partial Class FrmClothingItems
         'cboBelt
         '
         Me.cboBelt.FormattingEnabled = True
-        Me.cboBelt.Items.AddRange(New Object() {"Boots", "Dress", "Tennis"})
+        Me.cboBelt.Items.AddRange(New Object() {"Brown", "Black"})
         Me.cboBelt.Location = New System.Drawing.Point(98, 201)
         Me.cboBelt.Name = "cboBelt"
         Me.cboBelt.Size = New System.Drawing.Size(121, 21)

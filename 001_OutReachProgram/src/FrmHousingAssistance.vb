@@ -1,7 +1,7 @@
 Public Class FrmHousingAssistance
 
     Private Sub chkPermanentHousingAssistance_CheckedChanged(sender As Object, e As EventArgs) Handles chkPermanentHousingAssistance.CheckedChanged
-        grpSSVFAssistance.Visible = True
+        grpSSVFAssistance.Visible = chkPermanentHousingAssistance.Checked
 
     End Sub
     Private Sub btnHousingSubmit_Click(sender As Object, e As EventArgs) Handles btnHousingSubmit.Click

@@ -50,7 +50,7 @@ Partial Public Class FrmOutReachProgram
 
         ' These counters are reset after the NumericUpDown values above. Setting a control's Value
         ' to 0 raises its ValueChanged handler, which moves intTotalDependants and the band
-        ' counter by one. Resetting here overwrites whatever those handler calls left behind.
+        ' counter with it. Resetting here overwrites whatever those handler calls left behind.
         intTotalDependants = 0
         intZeroToFour = 0
         intFiveToEighteen = 0
@@ -434,13 +434,15 @@ Partial Public Class FrmOutReachProgram
             objContactInfoManager.addMiddleName(txtMiddle.Text)
             objContactInfoManager.addStreet(txtAddress.Text)
             objContactInfoManager.addCity(txtCity.Text)
+            objContactInfoManager.addState(txtState.Text)
             objContactInfoManager.addZipCode(txtZipCode.Text)
             objContactInfoManager.addTelephone(txtPhoneNumberFirstDigits.Text, txtPhoneNumberSecondDigits.Text, txtPhoneNumberThirdDigits.Text)
+            objContactInfoManager.addEmail(txtEmailAddress.Text)
 
             objServicesManager.addServiceClothing(chkClothing.Checked)
             objServicesManager.addServiceFood(chkFood.Checked)
             objServicesManager.addServiceHygene(chkHygieneItems.Checked)
-            objServicesManager.addServiceHousing(chkHouseholdItems.Checked)
+            objServicesManager.addServiceHousing(chkHousingAssistance.Checked)
             objServicesManager.addServiceFurniture(chkFurniture.Checked)
             objServicesManager.addServiceSmallAppliances(chkSmallAppliances.Checked)
             objServicesManager.addServiceEmployment(chkEmploymentAssistance.Checked)
@@ -473,80 +475,79 @@ Partial Public Class FrmOutReachProgram
     End Sub
 
     ''' <summary>
-    ''' Each ValueChanged is counted as a single step up or down against intZeroToFour. For example,
-    ''' going from 2 to 3 adds 1 to the band and to the total. Any value not above the stored count
-    ''' is treated as a decrease of one. The band counter and intTotalDependants must stay in step
-    ''' for the label to match the controls.
+    ''' Each ValueChanged moves the total by the difference between the new Value and intZeroToFour,
+    ''' then stores the new Value. For example, going from 2 to 5 adds 3 to the total. The band
+    ''' counter and intTotalDependants must stay in step for the label to match the controls.
     ''' </summary>
     Private Sub nmcZeroToFour_ValueChanged(sender As Object, e As EventArgs) Handles nmcZeroToFour.ValueChanged
         If nmcZeroToFour.Value > intZeroToFour Then
-            intTotalDependants += 1
+            intTotalDependants += nmcZeroToFour.Value - intZeroToFour
             lblTotalDependents.Text = intTotalDependants.ToString
-            intZeroToFour += 1
+            intZeroToFour = nmcZeroToFour.Value
         Else
-            intTotalDependants -= 1
+            intTotalDependants -= intZeroToFour - nmcZeroToFour.Value
             lblTotalDependents.Text = intTotalDependants.ToString
-            intZeroToFour -= 1
+            intZeroToFour = nmcZeroToFour.Value
         End If
     End Sub
 
     Private Sub nmcFiveToEighteen_ValueChanged(sender As Object, e As EventArgs) Handles nmcFiveToEighteen.ValueChanged
         If nmcFiveToEighteen.Value > intFiveToEighteen Then
-            intTotalDependants += 1
+            intTotalDependants += nmcFiveToEighteen.Value - intFiveToEighteen
             lblTotalDependents.Text = intTotalDependants.ToString
-            intFiveToEighteen += 1
+            intFiveToEighteen = nmcFiveToEighteen.Value
         Else
-            intTotalDependants -= 1
+            intTotalDependants -= intFiveToEighteen - nmcFiveToEighteen.Value
             lblTotalDependents.Text = intTotalDependants.ToString
-            intFiveToEighteen -= 1
+            intFiveToEighteen = nmcFiveToEighteen.Value
         End If
     End Sub
 
     Private Sub nmcEighteenToTwentyFive_ValueChanged(sender As Object, e As EventArgs) Handles nmcEighteenToTwentyFive.ValueChanged
         If nmcEighteenToTwentyFive.Value > intEighteenToTwentyFive Then
-            intTotalDependants += 1
+            intTotalDependants += nmcEighteenToTwentyFive.Value - intEighteenToTwentyFive
             lblTotalDependents.Text = intTotalDependants.ToString
-            intEighteenToTwentyFive += 1
+            intEighteenToTwentyFive = nmcEighteenToTwentyFive.Value
         Else
-            intTotalDependants -= 1
+            intTotalDependants -= intEighteenToTwentyFive - nmcEighteenToTwentyFive.Value
             lblTotalDependents.Text = intTotalDependants.ToString
-            intEighteenToTwentyFive -= 1
+            intEighteenToTwentyFive = nmcEighteenToTwentyFive.Value
         End If
     End Sub
 
     Private Sub nmcTwentyFiveToSixtyFive_ValueChanged(sender As Object, e As EventArgs) Handles nmcTwentyFiveToSixtyFive.ValueChanged
         If nmcTwentyFiveToSixtyFive.Value > intTwentyFiveToSixtyFive Then
-            intTotalDependants += 1
+            intTotalDependants += nmcTwentyFiveToSixtyFive.Value - intTwentyFiveToSixtyFive
             lblTotalDependents.Text = intTotalDependants.ToString
-            intTwentyFiveToSixtyFive += 1
+            intTwentyFiveToSixtyFive = nmcTwentyFiveToSixtyFive.Value
         Else
-            intTotalDependants -= 1
+            intTotalDependants -= intTwentyFiveToSixtyFive - nmcTwentyFiveToSixtyFive.Value
             lblTotalDependents.Text = intTotalDependants.ToString
-            intTwentyFiveToSixtyFive -= 1
+            intTwentyFiveToSixtyFive = nmcTwentyFiveToSixtyFive.Value
         End If
     End Sub
 
     Private Sub nmcSixtyFiveToEighty_ValueChanged(sender As Object, e As EventArgs) Handles nmcSixtyFiveToEighty.ValueChanged
         If nmcSixtyFiveToEighty.Value > intSixtyFiveToEighty Then
-            intTotalDependants += 1
+            intTotalDependants += nmcSixtyFiveToEighty.Value - intSixtyFiveToEighty
             lblTotalDependents.Text = intTotalDependants.ToString
-            intSixtyFiveToEighty += 1
+            intSixtyFiveToEighty = nmcSixtyFiveToEighty.Value
         Else
-            intTotalDependants -= 1
+            intTotalDependants -= intSixtyFiveToEighty - nmcSixtyFiveToEighty.Value
             lblTotalDependents.Text = intTotalDependants.ToString
-            intSixtyFiveToEighty -= 1
+            intSixtyFiveToEighty = nmcSixtyFiveToEighty.Value
         End If
     End Sub
 
     Private Sub nmcEightyPlus_ValueChanged(sender As Object, e As EventArgs) Handles nmcEightyPlus.ValueChanged
         If nmcEightyPlus.Value > intEightyPlus Then
-            intTotalDependants += 1
+            intTotalDependants += nmcEightyPlus.Value - intEightyPlus
             lblTotalDependents.Text = intTotalDependants.ToString
-            intEightyPlus += 1
+            intEightyPlus = nmcEightyPlus.Value
         Else
-            intTotalDependants -= 1
+            intTotalDependants -= intEightyPlus - nmcEightyPlus.Value
             lblTotalDependents.Text = intTotalDependants.ToString
-            intEightyPlus -= 1
+            intEightyPlus = nmcEightyPlus.Value
         End If
     End Sub
     Private Sub txtZipCode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtZipCode.KeyPress

@@ -1179,7 +1179,7 @@ Partial Class FrmOutReachProgram
         'txtSSN2
         '
         Me.txtSSN2.Location = New System.Drawing.Point(555, 24)
-        Me.txtSSN2.MaxLength = 9
+        Me.txtSSN2.MaxLength = 2
         Me.txtSSN2.Name = "txtSSN2"
         Me.txtSSN2.Size = New System.Drawing.Size(19, 20)
         Me.txtSSN2.TabIndex = 44

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Keeps the names, address and telephone of every intake submitted while the form is open, one
-''' entry per list for each intake, in the order submitted.
+''' Keeps the names, address, telephone and email of every intake submitted while the form is
+''' open, one entry per list for each intake, in the order submitted.
 ''' </summary>
 Public Class clsContactInfoManager
 
@@ -9,8 +9,10 @@ Public Class clsContactInfoManager
     Public ReadOnly MiddleNames As New List(Of String)
     Public ReadOnly Streets As New List(Of String)
     Public ReadOnly Cities As New List(Of String)
+    Public ReadOnly States As New List(Of String)
     Public ReadOnly ZipCodes As New List(Of String)
     Public ReadOnly Telephones As New List(Of String)
+    Public ReadOnly Emails As New List(Of String)
 
     Public Sub addLastName(ByVal strLastName As String)
         LastNames.Add(strLastName)
@@ -32,6 +34,10 @@ Public Class clsContactInfoManager
         Cities.Add(strCity)
     End Sub
 
+    Public Sub addState(ByVal strState As String)
+        States.Add(strState)
+    End Sub
+
     Public Sub addZipCode(ByVal strZipCode As String)
         ZipCodes.Add(strZipCode)
     End Sub
@@ -41,6 +47,10 @@ Public Class clsContactInfoManager
     ''' </summary>
     Public Sub addTelephone(ByVal strFirst As String, ByVal strSecond As String, ByVal strThird As String)
         Telephones.Add(strFirst & "-" & strSecond & "-" & strThird)
+    End Sub
+
+    Public Sub addEmail(ByVal strEmail As String)
+        Emails.Add(strEmail)
     End Sub
 
 End Class

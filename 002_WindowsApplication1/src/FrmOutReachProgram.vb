@@ -6,8 +6,8 @@ Public Class FrmOutReachProgram
     ''' </summary>
     Dim intProgressCheck As Integer = 0
     ''' <summary>
-    ''' Running total shown in lblTotalDependents. Each band's ValueChanged handler moves it by one,
-    ''' and it is only rebuilt from zero in ClearAll.
+    ''' Running total shown in lblTotalDependents. Each band's ValueChanged handler moves it by that
+    ''' band's change, and it is only rebuilt from zero in ClearAll.
     ''' </summary>
     Dim intTotalDependants As Integer = 0
     ''' <summary>
@@ -59,8 +59,8 @@ Public Class FrmOutReachProgram
         nmcEightyPlus.Value = 0
         'Dependant section
         lblTotalDependents.Text = String.Empty
-        ' This has to come after the NumericUpDown resets above. Otherwise the ValueChanged
-        ' handlers they fire would leave the tallies off by one each, e.g. at -1 instead of 0.
+        ' This has to come after the NumericUpDown resets above, so that whatever the
+        ' ValueChanged handlers they fire leave behind is overwritten.
         intTotalDependants = 0
         intZeroToFour = 0
         intFiveToEighteen = 0
@@ -252,42 +252,42 @@ Public Class FrmOutReachProgram
         'This code will allow the dependant section to auticatlluy generate a total for the form
         'This if statement below does the capturing of the increases
         If (nmcZeroToFour.Value > intZeroToFour) Then
-            intTotalDependants = intTotalDependants + 1
+            intTotalDependants = intTotalDependants + (nmcZeroToFour.Value - intZeroToFour)
             lblTotalDependents.Text = (intTotalDependants.ToString)
-            intZeroToFour = intZeroToFour + 1
+            intZeroToFour = nmcZeroToFour.Value
         Else
             'This part picks the decreases
-            intTotalDependants = intTotalDependants - 1
+            intTotalDependants = intTotalDependants - (intZeroToFour - nmcZeroToFour.Value)
             lblTotalDependents.Text = (intTotalDependants.ToString)
-            intZeroToFour = intZeroToFour - 1
+            intZeroToFour = nmcZeroToFour.Value
         End If
     End Sub
     Private Sub nmcFiveToEighteen_ValueChanged(sender As Object, e As EventArgs) Handles nmcFiveToEighteen.ValueChanged
         'This code will allow the dependant section to auticatlluy generate a total for the form
         'This if statement below does the capturing of the increases
         If (nmcFiveToEighteen.Value > intFiveToEighteen) Then
-            intTotalDependants = intTotalDependants + 1
+            intTotalDependants = intTotalDependants + (nmcFiveToEighteen.Value - intFiveToEighteen)
             lblTotalDependents.Text = (intTotalDependants.ToString)
-            intFiveToEighteen = intFiveToEighteen + 1
+            intFiveToEighteen = nmcFiveToEighteen.Value
         Else
             'This part picks the decreases
-            intTotalDependants = intTotalDependants - 1
+            intTotalDependants = intTotalDependants - (intFiveToEighteen - nmcFiveToEighteen.Value)
             lblTotalDependents.Text = (intTotalDependants.ToString)
-            intFiveToEighteen = intFiveToEighteen - 1
+            intFiveToEighteen = nmcFiveToEighteen.Value
         End If
     End Sub
     Private Sub nmcEighteenToTwentyFive_ValueChanged(sender As Object, e As EventArgs) Handles nmcEighteenToTwentyFive.ValueChanged
         'This code will allow the dependant section to auticatlluy generate a total for the form
         'This if statement below does the capturing of the increases
         If (nmcEighteenToTwentyFive.Value > intEighteenToTwentyFive) Then
-            intTotalDependants = intTotalDependants + 1
+            intTotalDependants = intTotalDependants + (nmcEighteenToTwentyFive.Value - intEighteenToTwentyFive)
             lblTotalDependents.Text = (intTotalDependants.ToString)
-            intEighteenToTwentyFive = intEighteenToTwentyFive + 1
+            intEighteenToTwentyFive = nmcEighteenToTwentyFive.Value
         Else
             'This part picks the decreases
-            intTotalDependants = intTotalDependants - 1
+            intTotalDependants = intTotalDependants - (intEighteenToTwentyFive - nmcEighteenToTwentyFive.Value)
             lblTotalDependents.Text = (intTotalDependants.ToString)
-            intEighteenToTwentyFive = intEighteenToTwentyFive - 1
+            intEighteenToTwentyFive = nmcEighteenToTwentyFive.Value
         End If
     End Sub
 
@@ -295,28 +295,28 @@ Public Class FrmOutReachProgram
         'This code will allow the dependant section to auticatlluy generate a total for the form
         'This if statement below does the capturing of the increases
         If (nmcTwentyFiveToSixtyFive.Value > intTwentyFiveToSixtyFive) Then
-            intTotalDependants = intTotalDependants + 1
+            intTotalDependants = intTotalDependants + (nmcTwentyFiveToSixtyFive.Value - intTwentyFiveToSixtyFive)
             lblTotalDependents.Text = (intTotalDependants.ToString)
-            intTwentyFiveToSixtyFive = intTwentyFiveToSixtyFive + 1
+            intTwentyFiveToSixtyFive = nmcTwentyFiveToSixtyFive.Value
         Else
             'This part picks the decreases
-            intTotalDependants = intTotalDependants - 1
+            intTotalDependants = intTotalDependants - (intTwentyFiveToSixtyFive - nmcTwentyFiveToSixtyFive.Value)
             lblTotalDependents.Text = (intTotalDependants.ToString)
-            intTwentyFiveToSixtyFive = intTwentyFiveToSixtyFive - 1
+            intTwentyFiveToSixtyFive = nmcTwentyFiveToSixtyFive.Value
         End If
     End Sub
     Private Sub nmcSixtyFiveToEighty_ValueChanged(sender As Object, e As EventArgs) Handles nmcSixtyFiveToEighty.ValueChanged
         'This code will allow the dependant section to auticatlluy generate a total for the form
         'This if statement below does the capturing of the increases
         If (nmcSixtyFiveToEighty.Value > intSixtyFiveToEighty) Then
-            intTotalDependants = intTotalDependants + 1
+            intTotalDependants = intTotalDependants + (nmcSixtyFiveToEighty.Value - intSixtyFiveToEighty)
             lblTotalDependents.Text = (intTotalDependants.ToString)
-            intSixtyFiveToEighty = intSixtyFiveToEighty + 1
+            intSixtyFiveToEighty = nmcSixtyFiveToEighty.Value
         Else
             'This part picks the decreases
-            intTotalDependants = intTotalDependants - 1
+            intTotalDependants = intTotalDependants - (intSixtyFiveToEighty - nmcSixtyFiveToEighty.Value)
             lblTotalDependents.Text = (intTotalDependants.ToString)
-            intSixtyFiveToEighty = intSixtyFiveToEighty - 1
+            intSixtyFiveToEighty = nmcSixtyFiveToEighty.Value
         End If
     End Sub
 
@@ -324,14 +324,14 @@ Public Class FrmOutReachProgram
         'This code will allow the dependant section to auticatlluy generate a total for the form
         'This if statement below does the capturing of the increases
         If (nmcEightyPlus.Value > intEightyPlus) Then
-            intTotalDependants = intTotalDependants + 1
+            intTotalDependants = intTotalDependants + (nmcEightyPlus.Value - intEightyPlus)
             lblTotalDependents.Text = (intTotalDependants.ToString)
-            intEightyPlus = intEightyPlus + 1
+            intEightyPlus = nmcEightyPlus.Value
         Else
             'This part picks the decreases
-            intTotalDependants = intTotalDependants - 1
+            intTotalDependants = intTotalDependants - (intEightyPlus - nmcEightyPlus.Value)
             lblTotalDependents.Text = (intTotalDependants.ToString)
-            intEightyPlus = intEightyPlus - 1
+            intEightyPlus = nmcEightyPlus.Value
         End If
     End Sub
 

@@ -772,7 +772,7 @@ Partial Class FrmServiceAssistance
         'ComboBox13
         '
         Me.ComboBox13.FormattingEnabled = True
-        Me.ComboBox13.Items.AddRange(New Object() {"Dress", "Jeans"})
+        Me.ComboBox13.Items.AddRange(New Object() {"Heavy", "Light"})
         Me.ComboBox13.Location = New System.Drawing.Point(98, 146)
         Me.ComboBox13.Name = "ComboBox13"
         Me.ComboBox13.Size = New System.Drawing.Size(121, 21)
@@ -781,7 +781,7 @@ Partial Class FrmServiceAssistance
         'ComboBox14
         '
         Me.ComboBox14.FormattingEnabled = True
-        Me.ComboBox14.Items.AddRange(New Object() {"Casual", "Dress", "Polo"})
+        Me.ComboBox14.Items.AddRange(New Object() {"Infinity", "Normal"})
         Me.ComboBox14.Location = New System.Drawing.Point(98, 119)
         Me.ComboBox14.Name = "ComboBox14"
         Me.ComboBox14.Size = New System.Drawing.Size(121, 21)
@@ -841,7 +841,7 @@ Partial Class FrmServiceAssistance
         'ComboBox18
         '
         Me.ComboBox18.FormattingEnabled = True
-        Me.ComboBox18.Items.AddRange(New Object() {"Boots", "Dress", "Tennis"})
+        Me.ComboBox18.Items.AddRange(New Object() {"Tall Socks", "Short Socks"})
         Me.ComboBox18.Location = New System.Drawing.Point(98, 173)
         Me.ComboBox18.Name = "ComboBox18"
         Me.ComboBox18.Size = New System.Drawing.Size(121, 21)
@@ -850,7 +850,7 @@ Partial Class FrmServiceAssistance
         'ComboBox7
         '
         Me.ComboBox7.FormattingEnabled = True
-        Me.ComboBox7.Items.AddRange(New Object() {"Dress", "Jeans"})
+        Me.ComboBox7.Items.AddRange(New Object() {"Skull Cap"})
         Me.ComboBox7.Location = New System.Drawing.Point(98, 65)
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.Size = New System.Drawing.Size(121, 21)
@@ -859,7 +859,7 @@ Partial Class FrmServiceAssistance
         'ComboBox8
         '
         Me.ComboBox8.FormattingEnabled = True
-        Me.ComboBox8.Items.AddRange(New Object() {"Casual", "Dress", "Polo"})
+        Me.ComboBox8.Items.AddRange(New Object() {"Long Johns"})
         Me.ComboBox8.Location = New System.Drawing.Point(98, 38)
         Me.ComboBox8.Name = "ComboBox8"
         Me.ComboBox8.Size = New System.Drawing.Size(121, 21)
@@ -919,7 +919,7 @@ Partial Class FrmServiceAssistance
         'ComboBox12
         '
         Me.ComboBox12.FormattingEnabled = True
-        Me.ComboBox12.Items.AddRange(New Object() {"Boots", "Dress", "Tennis"})
+        Me.ComboBox12.Items.AddRange(New Object() {"Waterproof", "Cloth"})
         Me.ComboBox12.Location = New System.Drawing.Point(98, 92)
         Me.ComboBox12.Name = "ComboBox12"
         Me.ComboBox12.Size = New System.Drawing.Size(121, 21)
