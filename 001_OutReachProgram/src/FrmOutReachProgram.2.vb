@@ -1,4 +1,0 @@
-Partial Public Class FrmOutReachProgram
-    Inherits System.Windows.Forms.Form
-
-End Class
