@@ -246,7 +246,7 @@ Partial Public Class FrmOutReachProgram
         grpServicesRequested.Visible = False
     End Sub
 
-    Private Sub btnBack_Click_1(sender As Object, e As EventArgs) Handles btnPersonalBack.Click
+    Private Sub btnPersonalBack_Click(sender As Object, e As EventArgs) Handles btnPersonalBack.Click
         grpClientOptions.Visible = True
         grpPersonalInfo.Visible = False
     End Sub
@@ -262,7 +262,7 @@ Partial Public Class FrmOutReachProgram
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnIncomeBack.Click
+    Private Sub btnIncomeBack_Click(sender As Object, e As EventArgs) Handles btnIncomeBack.Click
         grpIncomeInfo.Visible = False
         grpPersonalInfo.Visible = True
     End Sub
@@ -295,7 +295,7 @@ Partial Public Class FrmOutReachProgram
     ''' All fields are highlighted before the combined test, so every missing entry shows red at
     ''' once rather than one per click.
     ''' </summary>
-    Private Sub btnNext_Click(sender As Object, e As EventArgs) Handles btnPersonalNext.Click
+    Private Sub btnPersonalNext_Click(sender As Object, e As EventArgs) Handles btnPersonalNext.Click
         checkTextStatus(txtFirstName)
         checkTextStatus(txtLastName)
         checkTextStatus(txtMiddle)
@@ -373,7 +373,7 @@ Partial Public Class FrmOutReachProgram
     ''' Only the income and expense boxes are checked and highlighted here. The personal fields are
     ''' checked again at submit.
     ''' </summary>
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles btnIncomeNext.Click
+    Private Sub btnIncomeNext_Click(sender As Object, e As EventArgs) Handles btnIncomeNext.Click
         checkTextStatus(txtIncome)
         checkTextStatus(txtUtilities)
         checkTextStatus(txtFood)
@@ -558,7 +558,7 @@ Partial Public Class FrmOutReachProgram
         End If
     End Sub
 
-    Private Sub txtSSN_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSSN2.KeyPress
+    Private Sub txtSSN2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSSN2.KeyPress
         If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
@@ -600,7 +600,7 @@ Partial Public Class FrmOutReachProgram
         End If
     End Sub
 
-    Private Sub TextBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtLastFourSSNSearch.KeyPress
+    Private Sub txtLastFourSSNSearch_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtLastFourSSNSearch.KeyPress
         If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If

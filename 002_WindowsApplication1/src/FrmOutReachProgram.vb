@@ -135,7 +135,7 @@ Public Class FrmOutReachProgram
         grpServicesRequested.Visible = False
     End Sub
 
-    Private Sub btnBack_Click_1(sender As Object, e As EventArgs) Handles btnPersonalBack.Click
+    Private Sub btnPersonalBack_Click(sender As Object, e As EventArgs) Handles btnPersonalBack.Click
         'This button will take the user back to the "Client Options"
         grpClientOptions.Visible = True
         ' The Back buttons only swap two panels, because the panel holding the button is the only
@@ -157,7 +157,7 @@ Public Class FrmOutReachProgram
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnIncomeBack.Click
+    Private Sub btnIncomeBack_Click(sender As Object, e As EventArgs) Handles btnIncomeBack.Click
         grpIncomeInfo.Visible = False
         grpPersonalInfo.Visible = True
     End Sub
@@ -176,7 +176,7 @@ Public Class FrmOutReachProgram
         End If
     End Sub
 
-    Private Sub btnNext_Click(sender As Object, e As EventArgs) Handles btnPersonalNext.Click
+    Private Sub btnPersonalNext_Click(sender As Object, e As EventArgs) Handles btnPersonalNext.Click
         'This will provide the user with the "Income Information" form
         grpPersonalInfo.Visible = False
         grpIncomeInfo.Visible = True
@@ -200,7 +200,7 @@ Public Class FrmOutReachProgram
         End If
     End Sub
 
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles btnIncomeNext.Click
+    Private Sub btnIncomeNext_Click(sender As Object, e As EventArgs) Handles btnIncomeNext.Click
         grpIncomeInfo.Visible = False
         grpServicesRequested.Visible = True
         ' Same rule as the link above, so the Next button and the link cannot both step the bar
@@ -224,7 +224,7 @@ Public Class FrmOutReachProgram
 
     End Sub
 
-    Private Sub CheckBox21_CheckedChanged(sender As Object, e As EventArgs) Handles chkHousingAssistance.CheckedChanged
+    Private Sub chkHousingAssistance_CheckedChanged(sender As Object, e As EventArgs) Handles chkHousingAssistance.CheckedChanged
 
     End Sub
 
