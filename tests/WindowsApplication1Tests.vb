@@ -101,7 +101,7 @@ Public Class WindowsApplication1Tests
     <Fact>
     Public Sub DigitsOnly_NumberBoxesRefuseOtherKeys()
         Dim boxes As TextBox() = {frm.txtZipCode, frm.txtSSN, frm.txtBirthMonth, frm.txtBirthDay, frm.txtBirthYear,
-            frm.txtPhoneNumberFirstDigits, frm.txtPhoneNumberSecondDigits, frm.txtPhoneNumberThirdDigits, frm.TextBox1,
+            frm.txtPhoneNumberFirstDigits, frm.txtPhoneNumberSecondDigits, frm.txtPhoneNumberThirdDigits, frm.txtLastFourSSNSearch,
             frm.txtIncome, frm.txtUtilities, frm.txtFood, frm.txtResedentialPayment, frm.txtAutomotivePayment, frm.txtInsurancePayment, frm.txtMiscExpenses}
         For Each txt As TextBox In boxes
             Assert.True(KeyRefused(txt, "a"c), txt.Name)

@@ -135,7 +135,7 @@ Partial Class FrmOutReachProgram
         Me.grpClientOptions = New System.Windows.Forms.GroupBox()
         Me.btnNewClient = New System.Windows.Forms.Button()
         Me.btnReturningClient = New System.Windows.Forms.Button()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.txtLastFourSSNSearch = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label40 = New System.Windows.Forms.Label()
         Me.Label41 = New System.Windows.Forms.Label()
@@ -1259,7 +1259,7 @@ Partial Class FrmOutReachProgram
         '
         Me.grpClientOptions.Controls.Add(Me.btnNewClient)
         Me.grpClientOptions.Controls.Add(Me.btnReturningClient)
-        Me.grpClientOptions.Controls.Add(Me.TextBox1)
+        Me.grpClientOptions.Controls.Add(Me.txtLastFourSSNSearch)
         Me.grpClientOptions.Controls.Add(Me.Label2)
         Me.grpClientOptions.Location = New System.Drawing.Point(2, 2)
         Me.grpClientOptions.Name = "grpClientOptions"
@@ -1288,13 +1288,13 @@ Partial Class FrmOutReachProgram
         Me.btnReturningClient.Text = "Returning Client"
         Me.btnReturningClient.UseVisualStyleBackColor = True
         '
-        'TextBox1
+        'txtLastFourSSNSearch
         '
-        Me.TextBox1.Location = New System.Drawing.Point(306, 119)
-        Me.TextBox1.MaxLength = 4
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(100, 20)
-        Me.TextBox1.TabIndex = 9
+        Me.txtLastFourSSNSearch.Location = New System.Drawing.Point(306, 119)
+        Me.txtLastFourSSNSearch.MaxLength = 4
+        Me.txtLastFourSSNSearch.Name = "txtLastFourSSNSearch"
+        Me.txtLastFourSSNSearch.Size = New System.Drawing.Size(100, 20)
+        Me.txtLastFourSSNSearch.TabIndex = 9
         '
         'Label2
         '
@@ -1365,7 +1365,7 @@ Partial Class FrmOutReachProgram
     Friend WithEvents grpClientOptions As System.Windows.Forms.GroupBox
     Friend WithEvents btnNewClient As System.Windows.Forms.Button
     Friend WithEvents btnReturningClient As System.Windows.Forms.Button
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtLastFourSSNSearch As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents grpPersonalInfo As System.Windows.Forms.GroupBox
     Friend WithEvents rbtnFemale As System.Windows.Forms.RadioButton
