@@ -187,7 +187,7 @@ Partial Public Class FrmOutReachProgram
     ''' combo box.
     ''' </summary>
     Public Function checkBoxStatus(ByVal boxChecked, ByVal lblChecked)
-        If Convert.ToInt32(boxChecked.SelectedIndex) = -1 Then
+        If boxChecked.SelectedIndex = -1 Then
             lblChecked.BackColor = Color.Red
         Else
             lblChecked.BackColor = Color.Transparent
@@ -275,9 +275,9 @@ Partial Public Class FrmOutReachProgram
             txtCity.TextLength > 0 And txtState.TextLength > 0 And txtZipCode.TextLength > 0 And txtEmailAddress.TextLength > 0 And
             txtPhoneNumberThirdDigits.TextLength > 0 And txtPhoneNumberSecondDigits.TextLength > 0 And txtPhoneNumberFirstDigits.TextLength > 0 And
             txtBirthDay.TextLength > 0 And txtBirthMonth.TextLength > 0 And txtBirthYear.TextLength > 0 And (rbtnFemale.Checked Or rbtnMale.Checked) And
-            Not Convert.ToInt32(cboEthnicity.SelectedIndex) = -1 And Not Convert.ToInt32(cboMaritalStatus.SelectedIndex) = -1 And
-            Not Convert.ToInt32(cboEducation.SelectedIndex) = -1 And Not Convert.ToInt32(cboHousingStatus.SelectedIndex) = -1 And
-            Not Convert.ToInt32(cboBranchOfService.SelectedIndex) = -1 Then
+            Not cboEthnicity.SelectedIndex = -1 And Not cboMaritalStatus.SelectedIndex = -1 And
+            Not cboEducation.SelectedIndex = -1 And Not cboHousingStatus.SelectedIndex = -1 And
+            Not cboBranchOfService.SelectedIndex = -1 Then
 
             grpClientOptions.Visible = False
             grpPersonalInfo.Visible = False
@@ -330,9 +330,9 @@ Partial Public Class FrmOutReachProgram
             txtCity.TextLength > 0 And txtState.TextLength > 0 And txtZipCode.TextLength > 0 And txtEmailAddress.TextLength > 0 And
             txtPhoneNumberThirdDigits.TextLength > 0 And txtPhoneNumberSecondDigits.TextLength > 0 And txtPhoneNumberFirstDigits.TextLength > 0 And
             txtBirthDay.TextLength > 0 And txtBirthMonth.TextLength > 0 And txtBirthYear.TextLength > 0 And (rbtnFemale.Checked Or rbtnMale.Checked) And
-            Not Convert.ToInt32(cboEthnicity.SelectedIndex) = -1 And Not Convert.ToInt32(cboMaritalStatus.SelectedIndex) = -1 And
-            Not Convert.ToInt32(cboEducation.SelectedIndex) = -1 And Not Convert.ToInt32(cboHousingStatus.SelectedIndex) = -1 And
-            Not Convert.ToInt32(cboBranchOfService.SelectedIndex) = -1 Then
+            Not cboEthnicity.SelectedIndex = -1 And Not cboMaritalStatus.SelectedIndex = -1 And
+            Not cboEducation.SelectedIndex = -1 And Not cboHousingStatus.SelectedIndex = -1 And
+            Not cboBranchOfService.SelectedIndex = -1 Then
             grpPersonalInfo.Visible = False
             grpIncomeInfo.Visible = True
             If intProgressCheck = 1 Then
@@ -350,9 +350,9 @@ Partial Public Class FrmOutReachProgram
             txtCity.TextLength > 0 And txtState.TextLength > 0 And txtZipCode.TextLength > 0 And txtEmailAddress.TextLength > 0 And
             txtPhoneNumberThirdDigits.TextLength > 0 And txtPhoneNumberSecondDigits.TextLength > 0 And txtPhoneNumberFirstDigits.TextLength > 0 And
             txtBirthDay.TextLength > 0 And txtBirthMonth.TextLength > 0 And txtBirthYear.TextLength > 0 And (rbtnFemale.Checked Or rbtnMale.Checked) And
-            Not Convert.ToInt32(cboEthnicity.SelectedIndex) = -1 And Not Convert.ToInt32(cboMaritalStatus.SelectedIndex) = -1 And
-            Not Convert.ToInt32(cboEducation.SelectedIndex) = -1 And Not Convert.ToInt32(cboHousingStatus.SelectedIndex) = -1 And
-            Not Convert.ToInt32(cboBranchOfService.SelectedIndex) = -1 And
+            Not cboEthnicity.SelectedIndex = -1 And Not cboMaritalStatus.SelectedIndex = -1 And
+            Not cboEducation.SelectedIndex = -1 And Not cboHousingStatus.SelectedIndex = -1 And
+            Not cboBranchOfService.SelectedIndex = -1 And
             txtIncome.TextLength > 0 And txtUtilities.TextLength > 0 And txtFood.TextLength > 0 And txtResedentialPayment.TextLength > 0 And
             txtAutomotivePayment.TextLength > 0 And txtInsurancePayment.TextLength > 0 And txtMiscExpenses.TextLength > 0 Then
             grpClientOptions.Visible = False
@@ -414,9 +414,9 @@ Partial Public Class FrmOutReachProgram
             txtCity.TextLength > 0 And txtState.TextLength > 0 And txtZipCode.TextLength > 0 And txtEmailAddress.TextLength > 0 And
             txtPhoneNumberThirdDigits.TextLength > 0 And txtPhoneNumberSecondDigits.TextLength > 0 And txtPhoneNumberFirstDigits.TextLength > 0 And
             txtBirthDay.TextLength > 0 And txtBirthMonth.TextLength > 0 And txtBirthYear.TextLength > 0 And (rbtnFemale.Checked Or rbtnMale.Checked) And
-            Not Convert.ToInt32(cboEthnicity.SelectedIndex) = -1 And Not Convert.ToInt32(cboMaritalStatus.SelectedIndex) = -1 And
-            Not Convert.ToInt32(cboEducation.SelectedIndex) = -1 And Not Convert.ToInt32(cboHousingStatus.SelectedIndex) = -1 And
-            Not Convert.ToInt32(cboBranchOfService.SelectedIndex) = -1 Then
+            Not cboEthnicity.SelectedIndex = -1 And Not cboMaritalStatus.SelectedIndex = -1 And
+            Not cboEducation.SelectedIndex = -1 And Not cboHousingStatus.SelectedIndex = -1 And
+            Not cboBranchOfService.SelectedIndex = -1 Then
             ' The dependants count is taken from the label text, which the ValueChanged handlers
             ' keep current.
             objPersonalInfoManager.addServiceBranch(cboBranchOfService.Text)
