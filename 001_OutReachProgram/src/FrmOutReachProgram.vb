@@ -92,13 +92,13 @@ Partial Public Class FrmOutReachProgram
     ''' This is read once, when the form instance is built, and is never refreshed. A form left open
     ''' past midnight at month end still reports the earlier month.
     ''' </summary>
-    Private date1 As Date = Date.Now
+    Private dateCurrent As Date = Date.Now
     ''' <summary>
-    ''' Field initializers run in the order they are declared, so date1 must stay above this line.
-    ''' If the two were swapped, date1 would still be Date.MinValue here and this would always give
-    ''' "01". The "MM" format pads to two digits, so March gives "03".
+    ''' Field initializers run in the order they are declared, so dateCurrent must stay above this
+    ''' line. If the two were swapped, dateCurrent would still be Date.MinValue here and this would
+    ''' always give "01". The "MM" format pads to two digits, so March gives "03".
     ''' </summary>
-    Private monthCurrent As String = date1.ToString("MM")
+    Private monthCurrent As String = dateCurrent.ToString("MM")
 
     ''' <summary>
     ''' Each manager is created together with the form and lasts as long as it does. Every step of
