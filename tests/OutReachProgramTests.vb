@@ -3,7 +3,7 @@ Imports OutReachProgram
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The jobs of 001_OutReachProgram, each through the real main window and the forms it opens.
+''' What 001_OutReachProgram does, each part through the real main window and the forms it opens.
 ''' </summary>
 Public Class OutReachProgramTests
     Implements IDisposable

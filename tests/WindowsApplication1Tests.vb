@@ -1,7 +1,7 @@
 Imports WindowsApplication1
 
 ''' <summary>
-''' The jobs of 002_WindowsApplication1, each through the real main window and the Service
+''' What 002_WindowsApplication1 does, each part through the real main window and the Service
 ''' Assistance form it opens.
 ''' </summary>
 Public Class WindowsApplication1Tests
