@@ -48,17 +48,6 @@ Partial Public Class FrmOutReachProgram
         ' handlers rewrote it while the values changed.
         lblTotalDependents.Text = "0"
 
-        ' These counters are reset after the NumericUpDown values above. Setting a control's Value
-        ' to 0 raises its ValueChanged handler, which moves intTotalDependants and the band
-        ' counter with it. Resetting here overwrites whatever those handler calls left behind.
-        intTotalDependants = 0
-        intZeroToFour = 0
-        intFiveToEighteen = 0
-        intEighteenToTwentyFive = 0
-        intTwentyFiveToSixtyFive = 0
-        intSixtyFiveToEighty = 0
-        intEightyPlus = 0
-
         txtIncome.Clear()
         txtUtilities.Clear()
         txtFood.Clear()
@@ -480,75 +469,39 @@ Partial Public Class FrmOutReachProgram
     ''' counter and intTotalDependants must stay in step for the label to match the controls.
     ''' </summary>
     Private Sub nmcZeroToFour_ValueChanged(sender As Object, e As EventArgs) Handles nmcZeroToFour.ValueChanged
-        If nmcZeroToFour.Value > intZeroToFour Then
-            intTotalDependants += nmcZeroToFour.Value - intZeroToFour
-            lblTotalDependents.Text = intTotalDependants.ToString
-            intZeroToFour = nmcZeroToFour.Value
-        Else
-            intTotalDependants -= intZeroToFour - nmcZeroToFour.Value
-            lblTotalDependents.Text = intTotalDependants.ToString
-            intZeroToFour = nmcZeroToFour.Value
-        End If
+        intTotalDependants += nmcZeroToFour.Value - intZeroToFour
+        lblTotalDependents.Text = intTotalDependants.ToString
+        intZeroToFour = nmcZeroToFour.Value
     End Sub
 
     Private Sub nmcFiveToEighteen_ValueChanged(sender As Object, e As EventArgs) Handles nmcFiveToEighteen.ValueChanged
-        If nmcFiveToEighteen.Value > intFiveToEighteen Then
-            intTotalDependants += nmcFiveToEighteen.Value - intFiveToEighteen
-            lblTotalDependents.Text = intTotalDependants.ToString
-            intFiveToEighteen = nmcFiveToEighteen.Value
-        Else
-            intTotalDependants -= intFiveToEighteen - nmcFiveToEighteen.Value
-            lblTotalDependents.Text = intTotalDependants.ToString
-            intFiveToEighteen = nmcFiveToEighteen.Value
-        End If
+        intTotalDependants += nmcFiveToEighteen.Value - intFiveToEighteen
+        lblTotalDependents.Text = intTotalDependants.ToString
+        intFiveToEighteen = nmcFiveToEighteen.Value
     End Sub
 
     Private Sub nmcEighteenToTwentyFive_ValueChanged(sender As Object, e As EventArgs) Handles nmcEighteenToTwentyFive.ValueChanged
-        If nmcEighteenToTwentyFive.Value > intEighteenToTwentyFive Then
-            intTotalDependants += nmcEighteenToTwentyFive.Value - intEighteenToTwentyFive
-            lblTotalDependents.Text = intTotalDependants.ToString
-            intEighteenToTwentyFive = nmcEighteenToTwentyFive.Value
-        Else
-            intTotalDependants -= intEighteenToTwentyFive - nmcEighteenToTwentyFive.Value
-            lblTotalDependents.Text = intTotalDependants.ToString
-            intEighteenToTwentyFive = nmcEighteenToTwentyFive.Value
-        End If
+        intTotalDependants += nmcEighteenToTwentyFive.Value - intEighteenToTwentyFive
+        lblTotalDependents.Text = intTotalDependants.ToString
+        intEighteenToTwentyFive = nmcEighteenToTwentyFive.Value
     End Sub
 
     Private Sub nmcTwentyFiveToSixtyFive_ValueChanged(sender As Object, e As EventArgs) Handles nmcTwentyFiveToSixtyFive.ValueChanged
-        If nmcTwentyFiveToSixtyFive.Value > intTwentyFiveToSixtyFive Then
-            intTotalDependants += nmcTwentyFiveToSixtyFive.Value - intTwentyFiveToSixtyFive
-            lblTotalDependents.Text = intTotalDependants.ToString
-            intTwentyFiveToSixtyFive = nmcTwentyFiveToSixtyFive.Value
-        Else
-            intTotalDependants -= intTwentyFiveToSixtyFive - nmcTwentyFiveToSixtyFive.Value
-            lblTotalDependents.Text = intTotalDependants.ToString
-            intTwentyFiveToSixtyFive = nmcTwentyFiveToSixtyFive.Value
-        End If
+        intTotalDependants += nmcTwentyFiveToSixtyFive.Value - intTwentyFiveToSixtyFive
+        lblTotalDependents.Text = intTotalDependants.ToString
+        intTwentyFiveToSixtyFive = nmcTwentyFiveToSixtyFive.Value
     End Sub
 
     Private Sub nmcSixtyFiveToEighty_ValueChanged(sender As Object, e As EventArgs) Handles nmcSixtyFiveToEighty.ValueChanged
-        If nmcSixtyFiveToEighty.Value > intSixtyFiveToEighty Then
-            intTotalDependants += nmcSixtyFiveToEighty.Value - intSixtyFiveToEighty
-            lblTotalDependents.Text = intTotalDependants.ToString
-            intSixtyFiveToEighty = nmcSixtyFiveToEighty.Value
-        Else
-            intTotalDependants -= intSixtyFiveToEighty - nmcSixtyFiveToEighty.Value
-            lblTotalDependents.Text = intTotalDependants.ToString
-            intSixtyFiveToEighty = nmcSixtyFiveToEighty.Value
-        End If
+        intTotalDependants += nmcSixtyFiveToEighty.Value - intSixtyFiveToEighty
+        lblTotalDependents.Text = intTotalDependants.ToString
+        intSixtyFiveToEighty = nmcSixtyFiveToEighty.Value
     End Sub
 
     Private Sub nmcEightyPlus_ValueChanged(sender As Object, e As EventArgs) Handles nmcEightyPlus.ValueChanged
-        If nmcEightyPlus.Value > intEightyPlus Then
-            intTotalDependants += nmcEightyPlus.Value - intEightyPlus
-            lblTotalDependents.Text = intTotalDependants.ToString
-            intEightyPlus = nmcEightyPlus.Value
-        Else
-            intTotalDependants -= intEightyPlus - nmcEightyPlus.Value
-            lblTotalDependents.Text = intTotalDependants.ToString
-            intEightyPlus = nmcEightyPlus.Value
-        End If
+        intTotalDependants += nmcEightyPlus.Value - intEightyPlus
+        lblTotalDependents.Text = intTotalDependants.ToString
+        intEightyPlus = nmcEightyPlus.Value
     End Sub
     Private Sub txtZipCode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtZipCode.KeyPress
         ' Only digits and control keys such as Backspace get through. Any other key is marked

@@ -7,12 +7,12 @@ Public Class FrmOutReachProgram
     Dim intProgressCheck As Integer = 0
     ''' <summary>
     ''' Running total shown in lblTotalDependents. Each band's ValueChanged handler moves it by that
-    ''' band's change, and it is only rebuilt from zero in ClearAll.
+    ''' band's change.
     ''' </summary>
     Dim intTotalDependants As Integer = 0
     ''' <summary>
-    ''' The last value each dependant NumericUpDown had. A handler compares the new Value against
-    ''' this to tell an increase from a decrease.
+    ''' The last value each dependant NumericUpDown had. A handler moves the total by the difference
+    ''' between the new Value and this.
     ''' </summary>
     Dim intZeroToFour As Integer = 0
     Dim intFiveToEighteen As Integer = 0
@@ -50,7 +50,7 @@ Public Class FrmOutReachProgram
         cboHousingStatus.ResetText()
         cboMaritalStatus.ResetText()
         ' Setting a Value to 0 fires that control's ValueChanged when it was not already 0. That
-        ' handler moves the tallies and the label, so they are zeroed again further down.
+        ' handler takes the band off the total, so the tallies end at zero.
         nmcZeroToFour.Value = 0
         nmcFiveToEighteen.Value = 0
         nmcEighteenToTwentyFive.Value = 0
@@ -59,15 +59,6 @@ Public Class FrmOutReachProgram
         nmcEightyPlus.Value = 0
         'Dependant section
         lblTotalDependents.Text = String.Empty
-        ' This has to come after the NumericUpDown resets above, so that whatever the
-        ' ValueChanged handlers they fire leave behind is overwritten.
-        intTotalDependants = 0
-        intZeroToFour = 0
-        intFiveToEighteen = 0
-        intEighteenToTwentyFive = 0
-        intTwentyFiveToSixtyFive = 0
-        intSixtyFiveToEighty = 0
-        intEightyPlus = 0
         'Income section
         txtIncome.Clear()
         txtUtilities.Clear()
@@ -250,89 +241,41 @@ Public Class FrmOutReachProgram
 
     Private Sub nmcZeroToFour_ValueChanged(sender As Object, e As EventArgs) Handles nmcZeroToFour.ValueChanged
         'This code will allow the dependant section to auticatlluy generate a total for the form
-        'This if statement below does the capturing of the increases
-        If (nmcZeroToFour.Value > intZeroToFour) Then
-            intTotalDependants = intTotalDependants + (nmcZeroToFour.Value - intZeroToFour)
-            lblTotalDependents.Text = (intTotalDependants.ToString)
-            intZeroToFour = nmcZeroToFour.Value
-        Else
-            'This part picks the decreases
-            intTotalDependants = intTotalDependants - (intZeroToFour - nmcZeroToFour.Value)
-            lblTotalDependents.Text = (intTotalDependants.ToString)
-            intZeroToFour = nmcZeroToFour.Value
-        End If
+        intTotalDependants = intTotalDependants + (nmcZeroToFour.Value - intZeroToFour)
+        lblTotalDependents.Text = (intTotalDependants.ToString)
+        intZeroToFour = nmcZeroToFour.Value
     End Sub
     Private Sub nmcFiveToEighteen_ValueChanged(sender As Object, e As EventArgs) Handles nmcFiveToEighteen.ValueChanged
         'This code will allow the dependant section to auticatlluy generate a total for the form
-        'This if statement below does the capturing of the increases
-        If (nmcFiveToEighteen.Value > intFiveToEighteen) Then
-            intTotalDependants = intTotalDependants + (nmcFiveToEighteen.Value - intFiveToEighteen)
-            lblTotalDependents.Text = (intTotalDependants.ToString)
-            intFiveToEighteen = nmcFiveToEighteen.Value
-        Else
-            'This part picks the decreases
-            intTotalDependants = intTotalDependants - (intFiveToEighteen - nmcFiveToEighteen.Value)
-            lblTotalDependents.Text = (intTotalDependants.ToString)
-            intFiveToEighteen = nmcFiveToEighteen.Value
-        End If
+        intTotalDependants = intTotalDependants + (nmcFiveToEighteen.Value - intFiveToEighteen)
+        lblTotalDependents.Text = (intTotalDependants.ToString)
+        intFiveToEighteen = nmcFiveToEighteen.Value
     End Sub
     Private Sub nmcEighteenToTwentyFive_ValueChanged(sender As Object, e As EventArgs) Handles nmcEighteenToTwentyFive.ValueChanged
         'This code will allow the dependant section to auticatlluy generate a total for the form
-        'This if statement below does the capturing of the increases
-        If (nmcEighteenToTwentyFive.Value > intEighteenToTwentyFive) Then
-            intTotalDependants = intTotalDependants + (nmcEighteenToTwentyFive.Value - intEighteenToTwentyFive)
-            lblTotalDependents.Text = (intTotalDependants.ToString)
-            intEighteenToTwentyFive = nmcEighteenToTwentyFive.Value
-        Else
-            'This part picks the decreases
-            intTotalDependants = intTotalDependants - (intEighteenToTwentyFive - nmcEighteenToTwentyFive.Value)
-            lblTotalDependents.Text = (intTotalDependants.ToString)
-            intEighteenToTwentyFive = nmcEighteenToTwentyFive.Value
-        End If
+        intTotalDependants = intTotalDependants + (nmcEighteenToTwentyFive.Value - intEighteenToTwentyFive)
+        lblTotalDependents.Text = (intTotalDependants.ToString)
+        intEighteenToTwentyFive = nmcEighteenToTwentyFive.Value
     End Sub
 
     Private Sub nmcTwentyFiveToSixtyFive_ValueChanged(sender As Object, e As EventArgs) Handles nmcTwentyFiveToSixtyFive.ValueChanged
         'This code will allow the dependant section to auticatlluy generate a total for the form
-        'This if statement below does the capturing of the increases
-        If (nmcTwentyFiveToSixtyFive.Value > intTwentyFiveToSixtyFive) Then
-            intTotalDependants = intTotalDependants + (nmcTwentyFiveToSixtyFive.Value - intTwentyFiveToSixtyFive)
-            lblTotalDependents.Text = (intTotalDependants.ToString)
-            intTwentyFiveToSixtyFive = nmcTwentyFiveToSixtyFive.Value
-        Else
-            'This part picks the decreases
-            intTotalDependants = intTotalDependants - (intTwentyFiveToSixtyFive - nmcTwentyFiveToSixtyFive.Value)
-            lblTotalDependents.Text = (intTotalDependants.ToString)
-            intTwentyFiveToSixtyFive = nmcTwentyFiveToSixtyFive.Value
-        End If
+        intTotalDependants = intTotalDependants + (nmcTwentyFiveToSixtyFive.Value - intTwentyFiveToSixtyFive)
+        lblTotalDependents.Text = (intTotalDependants.ToString)
+        intTwentyFiveToSixtyFive = nmcTwentyFiveToSixtyFive.Value
     End Sub
     Private Sub nmcSixtyFiveToEighty_ValueChanged(sender As Object, e As EventArgs) Handles nmcSixtyFiveToEighty.ValueChanged
         'This code will allow the dependant section to auticatlluy generate a total for the form
-        'This if statement below does the capturing of the increases
-        If (nmcSixtyFiveToEighty.Value > intSixtyFiveToEighty) Then
-            intTotalDependants = intTotalDependants + (nmcSixtyFiveToEighty.Value - intSixtyFiveToEighty)
-            lblTotalDependents.Text = (intTotalDependants.ToString)
-            intSixtyFiveToEighty = nmcSixtyFiveToEighty.Value
-        Else
-            'This part picks the decreases
-            intTotalDependants = intTotalDependants - (intSixtyFiveToEighty - nmcSixtyFiveToEighty.Value)
-            lblTotalDependents.Text = (intTotalDependants.ToString)
-            intSixtyFiveToEighty = nmcSixtyFiveToEighty.Value
-        End If
+        intTotalDependants = intTotalDependants + (nmcSixtyFiveToEighty.Value - intSixtyFiveToEighty)
+        lblTotalDependents.Text = (intTotalDependants.ToString)
+        intSixtyFiveToEighty = nmcSixtyFiveToEighty.Value
     End Sub
 
     Private Sub nmcEightyPlus_ValueChanged(sender As Object, e As EventArgs) Handles nmcEightyPlus.ValueChanged
         'This code will allow the dependant section to auticatlluy generate a total for the form
-        'This if statement below does the capturing of the increases
-        If (nmcEightyPlus.Value > intEightyPlus) Then
-            intTotalDependants = intTotalDependants + (nmcEightyPlus.Value - intEightyPlus)
-            lblTotalDependents.Text = (intTotalDependants.ToString)
-            intEightyPlus = nmcEightyPlus.Value
-        Else
-            'This part picks the decreases
-            intTotalDependants = intTotalDependants - (intEightyPlus - nmcEightyPlus.Value)
-            lblTotalDependents.Text = (intTotalDependants.ToString)
-            intEightyPlus = nmcEightyPlus.Value
-        End If
+        intTotalDependants = intTotalDependants + (nmcEightyPlus.Value - intEightyPlus)
+        lblTotalDependents.Text = (intTotalDependants.ToString)
+        intEightyPlus = nmcEightyPlus.Value
     End Sub
 
     Private Sub txtZipCode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtZipCode.KeyPress
